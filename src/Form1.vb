@@ -1,3 +1,4 @@
+Imports Microsoft.Win32
 Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -7,6 +8,38 @@ Public Class Form1
         Menu1Gyome.Checked = My.Settings.IGyomeTitle
         MenuDelmiter.Checked = My.Settings.DelmiterJido
         MenuRHeaderR1C1.Checked = My.Settings.RHeaderR1C1
+
+        ' 初回起動時は利用開始日、時刻とPINを書き込む（Form5が表示する）
+        Dim aMainKey As RegistryKey = Registry.CurrentUser.CreateSubKey(gRegPath)
+        If aMainKey.GetValue("FirstRunDay") Is Nothing Then
+            aMainKey.SetValue("FirstRunDay", Format(Now, "yyyy/MM/dd"))
+            aMainKey.SetValue("FirstRunTime", Format(Now, "HH:mm:ss"))
+            aMainKey.SetValue("PIN", CStr(New Random().Next(1000, 10000)) & GetComputerNmTo2Chr())
+        End If
+        Dim strPIN As String = CStr(aMainKey.GetValue("PIN"))
+        Dim strFirstRunDay As String = CStr(aMainKey.GetValue("FirstRunDay"))
+        Dim strRcode As String = CStr(aMainKey.GetValue("Rcode"))
+        Dim i_target As Integer = Val(Microsoft.VisualBasic.Right(strFirstRunDay, 2)) + Val(Microsoft.VisualBasic.Right(CStr(aMainKey.GetValue("FirstRunTime")), 2))
+        aMainKey.Close()
+
+        ' 登録済みかどうかは Form5.Regstry_read と同じ規則で判定する
+        Dim blnActive As Boolean
+        If Microsoft.VisualBasic.Left(strRcode, 2) = gMuseigenC Then
+            blnActive = (strRcode = gMuseigenC & mActiveTbl(gMuseigen))
+        Else
+            blnActive = (Microsoft.VisualBasic.Right(strPIN, 2) & strRcode = GetComputerNmTo2Chr() & mActiveTbl(i_target))
+        End If
+
+        If blnActive Then
+            gActiveGo = "good"
+        Else
+            gActiveGo = "ng"
+            '試用期間を過ぎたら設定を使えなくする（Form5でライセンスキーを設定すると戻る）
+            If DateDiff(DateInterval.Day, CDate(strFirstRunDay), Today) > gShiyouKikan Then
+                gShiyouFlg = "end"
+                MenuSetting.Enabled = False
+            End If
+        End If
 
     End Sub
 

@@ -4,6 +4,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub MyApplicationOpensTheDefaultForm1AsTheMainWindow()
+        NewMainForm()
         Dim isDefaultInstance As Boolean, title As String = Nothing
         WhenShown(Of Form1)(
             Sub(f)
