@@ -58,6 +58,19 @@ Public Class Form1
 
     End Sub
 
+    Private Sub DataGridView1_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyDown
+        If e.Control AndAlso e.KeyCode = Keys.V Then
+            ' Mono's grid also opens the current cell for editing on this key, with the clipboard
+            ' text in it: that edit is dropped and the focus given back to the grid.
+            DataGridView1.CancelEdit()
+            DataGridView1.Focus()
+            Common.Paste(DataGridView1, "NewRow")
+        ElseIf e.KeyCode = Keys.Delete Then
+            Common.Delete(DataGridView1)
+        End If
+
+    End Sub
+
     Private Sub MenuVersion_Click(sender As Object, e As EventArgs) Handles MenuVersion.Click
         Dim frmVersion As New Form5
 

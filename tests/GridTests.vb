@@ -1,0 +1,70 @@
+Imports System.Reflection
+Imports CsvFileEditer3
+
+Public Class GridTests
+
+    ' Form1's grid, shown, with the given rows above the new row at the bottom.
+    Private Shared Function ShownGrid(rows As Integer) As DataGridView
+        Dim main = NewMainForm()
+        main.Show()
+        If rows > 0 Then main.DataGridView1.Rows.Add(rows)
+        Return main.DataGridView1
+    End Function
+
+    ' A key pressed in the grid: its KeyDown event reaches Form1's handler.
+    Private Shared Sub PressKey(grid As DataGridView, keyData As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(keyData)})
+    End Sub
+
+    Private Shared Function RowText(grid As DataGridView, index As Integer) As String
+        Return String.Join(",", grid.Rows(index).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))
+    End Function
+
+    <Fact>
+    Public Sub CtrlVPastesTabSeparatedLinesFromTheSelectedCell()
+        Dim grid = ShownGrid(3)
+        grid.CurrentCell = grid(1, 1)
+        Clipboard.SetText("a" & vbTab & "b" & vbNewLine & "c" & vbTab & "d")
+
+        PressKey(grid, Keys.Control Or Keys.V)
+
+        Assert.Equal(",,,,,,,,,", RowText(grid, 0))
+        Assert.Equal(",a,b,,,,,,,", RowText(grid, 1))
+        Assert.Equal(",c,d,,,,,,,", RowText(grid, 2))
+        Assert.Equal(4, grid.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PastedOnTheNewRowAddsRowsAndDropsColumnsPastTheLast()
+        Dim grid = ShownGrid(0)
+        grid.CurrentCell = grid(8, 0)
+        Clipboard.SetText("x" & vbTab & "y" & vbTab & "z" & vbNewLine & "u" & vbTab & "v" & vbTab & "w")
+
+        PressKey(grid, Keys.Control Or Keys.V)
+
+        Assert.Equal(3, grid.Rows.Count)
+        Assert.Equal(",,,,,,,,x,y", RowText(grid, 0))
+        Assert.Equal(",,,,,,,,u,v", RowText(grid, 1))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteClearsTheSelectedCellsButNothingWhileAWholeRowIsSelected()
+        Dim grid = ShownGrid(2)
+        For Each cell As DataGridViewCell In grid.Rows(0).Cells.Cast(Of DataGridViewCell)().Concat(grid.Rows(1).Cells.Cast(Of DataGridViewCell)())
+            cell.Value = "v"
+        Next
+        grid.CurrentCell = grid(1, 0)
+        grid(2, 0).Selected = True
+
+        PressKey(grid, Keys.Delete)
+
+        Assert.Equal("v,,,v,v,v,v,v,v,v", RowText(grid, 0))
+        Assert.Equal("v,v,v,v,v,v,v,v,v,v", RowText(grid, 1))
+
+        grid.ClearSelection()
+        grid.Rows(1).Selected = True
+        Common.Delete(grid)
+
+        Assert.Equal("v,v,v,v,v,v,v,v,v,v", RowText(grid, 1))
+    End Sub
+End Class
