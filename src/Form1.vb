@@ -12,8 +12,9 @@ Public Class Form1
         ' 初回起動時は利用開始日、時刻とPINを書き込む（Form5が表示する）
         Dim aMainKey As RegistryKey = Registry.CurrentUser.CreateSubKey(gRegPath)
         If aMainKey.GetValue("FirstRunDay") Is Nothing Then
-            aMainKey.SetValue("FirstRunDay", Format(Now, "yyyy/MM/dd"))
-            aMainKey.SetValue("FirstRunTime", Format(Now, "HH:mm:ss"))
+            Dim dtFirstRun As Date = Now
+            aMainKey.SetValue("FirstRunDay", Format(dtFirstRun, "yyyy/MM/dd"))
+            aMainKey.SetValue("FirstRunTime", Format(dtFirstRun, "HH:mm:ss"))
             aMainKey.SetValue("PIN", CStr(New Random().Next(1000, 10000)) & GetComputerNmTo2Chr())
         End If
         Dim strPIN As String = CStr(aMainKey.GetValue("PIN"))
