@@ -9,9 +9,9 @@ Public Class Common
         Dim RowCount As Integer
         Dim ColumnCount As Integer
         Dim strTemp_tab() As String
-        ' Split keeps empty pieces, so clipboard text ending in a line break adds a last row of
-        ' one empty string, which is pasted too.
+        ' Split keeps empty pieces: the empty one after a closing line break is dropped.
         Dim strTemp_entor() As String = Split(Clipboard.GetText, vbNewLine)
+        If strTemp_entor.Length > 1 AndAlso strTemp_entor(strTemp_entor.Length - 1) = "" Then ReDim Preserve strTemp_entor(strTemp_entor.Length - 2)
 
 
         ' Any exception ends the paste without a message; cells already written keep their new
@@ -30,13 +30,14 @@ Public Class Common
                 y = .CurrentCell.RowIndex
                 RowCount = .Rows.Count - 1
 
-                ' With every cell selected the grid is emptied and data starts at row 0, column 0.
+                ' With every cell selected the grid is emptied and data starts at row 0, column 0;
+                ' rows are made again for the lines, past the old row count only with NewRow.
                 If .AreAllCellsSelected(True) = True Then
                     .Rows.Clear()
                     For idx1 As Integer = 0 To ar.Count - 1      '貼りつけるデータは範囲を制限
                         Dim strArray() As String = ar(idx1)
-                        If pNewRow = "NewRow" Then
-                            If y >= RowCount Then
+                        If pNewRow = "NewRow" OrElse idx1 < RowCount Then
+                            If idx1 >= .Rows.Count - 1 Then
                                 .Rows.Add()
                             End If
                         End If
@@ -48,9 +49,9 @@ Public Class Common
                 Else
 
                     Dim Csy, Csx As Integer
-                    ' The paste origin is SelectedCells(0), not CurrentCell.
-                    Csy = DataGrid.SelectedCells(0).RowIndex
-                    Csx = DataGrid.SelectedCells(0).ColumnIndex
+                    ' The paste origin is CurrentCell, where a dragged range starts.
+                    Csy = y
+                    Csx = .CurrentCell.ColumnIndex
 
                     For idx1 As Integer = 0 To ar.Count - 1      '貼りつけるデータは範囲を制限
                         Dim strArray() As String = ar(idx1)
@@ -67,6 +68,7 @@ Public Class Common
                                 DataGrid(Csx + idx2, Csy + idx1).Value = strArray(idx2).ToString
                             End If
                         Next
+                        y += 1
                     Next
                 End If
 

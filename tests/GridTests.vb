@@ -20,18 +20,43 @@ Public Class GridTests
         Return String.Join(",", grid.Rows(index).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))
     End Function
 
+    ' A range dragged from (1, 1) up to (1, 0), and a closing line break as a spreadsheet copies it.
     <Fact>
-    Public Sub CtrlVPastesTabSeparatedLinesFromTheSelectedCell()
-        Dim grid = ShownGrid(3)
+    Public Sub CtrlVPastesTabSeparatedLinesFromTheCurrentCellAddingRowsPastTheLast()
+        Dim grid = ShownGrid(2)
         grid.CurrentCell = grid(1, 1)
-        Clipboard.SetText("a" & vbTab & "b" & vbNewLine & "c" & vbTab & "d")
+        grid(1, 0).Selected = True
+        Clipboard.SetText("a" & vbTab & "b" & vbNewLine & "c" & vbTab & "d" & vbNewLine & "e" & vbNewLine)
 
         PressKey(grid, Keys.Control Or Keys.V)
 
         Assert.Equal(",,,,,,,,,", RowText(grid, 0))
         Assert.Equal(",a,b,,,,,,,", RowText(grid, 1))
         Assert.Equal(",c,d,,,,,,,", RowText(grid, 2))
-        Assert.Equal(4, grid.Rows.Count)
+        Assert.Equal(",e,,,,,,,,", RowText(grid, 3))
+        Assert.Equal(5, grid.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PasteWithAllCellsSelectedReplacesTheGrid()
+        Dim grid = ShownGrid(3)
+        grid.CurrentCell = grid(0, 0)
+        grid.SelectAll()
+        Clipboard.SetText("a" & vbTab & "b" & vbNewLine & "c")
+
+        PressKey(grid, Keys.Control Or Keys.V)
+
+        Assert.Equal("a,b,,,,,,,,", RowText(grid, 0))
+        Assert.Equal("c,,,,,,,,,", RowText(grid, 1))
+        Assert.Equal(3, grid.Rows.Count)
+
+        grid.SelectAll()
+        Clipboard.SetText("d" & vbNewLine & "e" & vbNewLine & "f")
+        Common.Paste(grid)
+
+        Assert.Equal("d,,,,,,,,,", RowText(grid, 0))
+        Assert.Equal("e,,,,,,,,,", RowText(grid, 1))
+        Assert.Equal(3, grid.Rows.Count)
     End Sub
 
     <Fact>
