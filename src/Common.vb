@@ -56,7 +56,7 @@ Public Class Common
                     For idx1 As Integer = 0 To ar.Count - 1      '貼りつけるデータは範囲を制限
                         Dim strArray() As String = ar(idx1)
                         If pNewRow = "NewRow" Then
-                            If y >= RowCount Then
+                            If Csy + idx1 >= RowCount Then
                                 .Rows.Add()
                             End If
                         End If
@@ -68,7 +68,6 @@ Public Class Common
                                 DataGrid(Csx + idx2, Csy + idx1).Value = strArray(idx2).ToString
                             End If
                         Next
-                        y += 1
                     Next
                 End If
 
