@@ -241,20 +241,20 @@ Public Class Form5
         Clipboard.SetText("license.request@mail.example 宛てに下記の情報を送って下さい。" & vbCrLf & "メール件名⇒そのままcsv3 ライセンスキー発行依頼メール" & vbCrLf & "メール本文⇒" & txtFirstRunDay.Text & "," & txtFirstRunTime.Text & "," & txtPinCode.Text)
         MessageBox.Show("ライセンスキー申請に必要な情報をクリップボードにコピーしました。" & vbCrLf & _
                         "メールに張り付けて、license@mail.example へ送信して下さい。" & vbCrLf & _
-                        "シングルユーザ版" & 880 & "円、無制限ユーザ版" & 5500 & "円、" & vbCrLf & _
+                        "シングルユーザ版" & gRyokin1 & "円、無制限ユーザ版" & gRyokin9 & "円、" & vbCrLf & _
                         "いずれかのご入金が確認でき次第ライセンスキーをお送りします。" & vbCrLf & _
                         "お問い合わせもメールでどうぞ。" & vbCrLf & _
                         "by Ex.Am.Pl", "そのままcsv3")
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Me.Close()
     End Sub
 
     Private Sub btnHelpKounyu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelpKounyu.Click
-        Dim flmCtrl As New Form6
+        Dim frmKounyu As New Form6
 
-        flmCtrl.ShowDialog()
+        frmKounyu.ShowDialog()
 
     End Sub
 End Class
