@@ -4,10 +4,8 @@ Public Class Common
 
     Public Shared Sub Paste(ByVal DataGrid As DataGridView, Optional ByVal pNewRow As String = "")
         Dim ar As New ArrayList()
-        Dim x As Integer = 0
         Dim y As Integer = 0
         Dim RowCount As Integer
-        Dim ColumnCount As Integer
         Dim strTemp_tab() As String
         ' Split keeps empty pieces: the empty one after a closing line break is dropped.
         Dim strTemp_entor() As String = Split(Clipboard.GetText, vbNewLine)
@@ -43,7 +41,7 @@ Public Class Common
                         End If
 
                         For idx2 As Integer = 0 To strArray.Length - 1
-                            DataGrid(idx2, idx1).Value = strArray(idx2).ToString
+                            DataGrid(idx2, idx1).Value = strArray(idx2)
                         Next
                     Next
                 Else
@@ -65,7 +63,7 @@ Public Class Common
                             ' Columns past the last grid column are dropped; rows get no such
                             ' check.
                             If Csx + idx2 <= DataGrid.Columns.Count - 1 Then
-                                DataGrid(Csx + idx2, Csy + idx1).Value = strArray(idx2).ToString
+                                DataGrid(Csx + idx2, Csy + idx1).Value = strArray(idx2)
                             End If
                         Next
                     Next
