@@ -35,9 +35,7 @@ Public Class Common
                     For idx1 As Integer = 0 To ar.Count - 1      '貼りつけるデータは範囲を制限
                         Dim strArray() As String = ar(idx1)
                         If pNewRow = "NewRow" OrElse idx1 < RowCount Then
-                            If idx1 >= .Rows.Count - 1 Then
-                                .Rows.Add()
-                            End If
+                            .Rows.Add()
                         End If
 
                         For idx2 As Integer = 0 To strArray.Length - 1
